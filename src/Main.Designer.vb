@@ -338,7 +338,7 @@ Partial Class Main
         Me.lSize.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lSize.Location = New System.Drawing.Point(708, 265)
         Me.lSize.Name = "lSize"
-        Me.lSize.Size = New System.Drawing.Size(93, 13)
+        Me.lSize.Size = New System.Drawing.Size(93, 15)
         Me.lSize.TabIndex = 29
         Me.lSize.Text = "0 KB"
         Me.lSize.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -193,7 +193,7 @@ NextGuy:
         If ListBox1.SelectedIndex > 0 Then
             pos = ListBox1.SelectedIndex - 1
             ListBox1.Items.Insert(pos, ListBox1.SelectedItem)
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(pos + 2)
             ListBox1.SelectedIndex = pos
         End If
     End Sub
@@ -378,7 +378,7 @@ NextGuy:
             If chkOpen.Checked = True Then
                 ' Removing the file name leaves the folder. For example, C:\out\all.txt opens
                 ' C:\out\.
-                System.Diagnostics.Process.Start(ReplaceAnyCase(f, Filename_Only(f), ""))
+                OpenURL(ReplaceAnyCase(f, Filename_Only(f), ""))
             End If
 
         End With

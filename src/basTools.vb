@@ -44,8 +44,14 @@ Module basTools
         Return Replace(sText, sFind, sReplace, 1, -1, CompareMethod.Text)
     End Function
 
+    ' Opens the address or folder with the desktop's handler. Mono on Linux cannot start one
+    ' itself, so xdg-open is asked there.
     Public Sub OpenURL(ByVal sURL As String)
-        Process.Start(sURL)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & sURL & """")
+        Else
+            Process.Start(sURL)
+        End If
     End Sub
 
 End Module

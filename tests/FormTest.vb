@@ -11,10 +11,16 @@ Public MustInherit Class FormTest
     Friend ReadOnly Window As Join_Text_Files.Main
     Friend ReadOnly Prompts As New Prompts()
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "JoinTextFiles.Tests")
+    Private Shared ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
 
     Protected Sub New()
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Directory.CreateDirectory(Folder)
+        ' The stand-in xdg-open notes what the program opens in the folder.
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Stubs) Then
+            Environment.SetEnvironmentVariable("PATH", Stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Path.Combine(Folder, "xdg-open.log"))
         Window = Join_Text_Files.My.MyProject.Forms.Main
         Window.Show()
         Application.DoEvents()
@@ -47,6 +53,16 @@ Public MustInherit Class FormTest
 
     Protected Function Names() As String()
         Return Window.ListBox1.Items.Cast(Of Object)().Select(Function(i) Trim(Split(i.ToString(), "<>")(0))).ToArray()
+    End Function
+
+    ' What xdg-open was asked to open, once it has been asked count times or five seconds have gone.
+    Protected Function Opened(count As Integer) As String()
+        Dim log = Environment.GetEnvironmentVariable("XDG_OPEN_LOG")
+        For i = 1 To 100
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Length >= count Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return If(File.Exists(log), File.ReadAllLines(log), {})
     End Function
 
     Protected Function LogHas(text As String) As Boolean

@@ -40,6 +40,15 @@ Public Class JoinTests
     End Sub
 
     <Fact>
+    Public Sub Join_WithOpenFolderTicked_OpensTheOutputsFolder()
+        AddFiles({MakeFile("a.txt", "One"), MakeFile("b.txt", "Two")})
+
+        Join(Path.Combine(Folder, "out.txt"))
+
+        Assert.Equal({Folder & "/"}, Opened(1))
+    End Sub
+
+    <Fact>
     Public Sub Join_FileGoneSinceItWasAddedGivesNothingForIt()
         Dim gone = MakeFile("b.txt", "Two")
         AddFiles({MakeFile("a.txt", "One"), gone})

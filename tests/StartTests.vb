@@ -17,4 +17,25 @@ Public Class StartTests
         Assert.Equal("0.00 KB", Window.lSize.Text)
     End Sub
 
+    <Fact>
+    Public Sub EstimatedSize_IsPainted()
+        Dim label = Window.lSize
+        Using image As New Drawing.Bitmap(label.Width, label.Height)
+            label.DrawToBitmap(image, New Drawing.Rectangle(Drawing.Point.Empty, label.Size))
+            Dim dark = From x In Enumerable.Range(0, image.Width), y In Enumerable.Range(0, image.Height)
+                       Where image.GetPixel(x, y).GetBrightness() < 0.5
+            Assert.NotEmpty(dark)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BuyItNowAndTheWebAddress_OpenTheOrderingPage()
+        Window.ORDERBUTTON.PerformClick()
+        ' A label has no PerformClick: this raises its Click event as a click of the mouse does.
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window.lblURL, {EventArgs.Empty})
+
+        Dim order = "http://www.contoso.example/order/join-text-files"
+        Assert.Equal({order, order}, Opened(2))
+    End Sub
+
 End Class
