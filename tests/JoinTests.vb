@@ -2,6 +2,35 @@ Public Class JoinTests
     Inherits FormTest
 
     <Fact>
+    Public Sub ReplaceRules_AddedFromTwoPrompts_EmptyFindAddsNothing_RemovedAfterYes()
+        Prompts.Answer("OK", "")
+        Window.Button7.PerformClick()
+        Assert.Equal(0, Window.R.Items.Count)
+
+        Prompts.Answer("OK", "cat")
+        Prompts.Answer("OK", "dog")
+        Window.Button7.PerformClick()
+        Assert.Equal({"cat ----> dog"}, Window.R.Items.Cast(Of String)())
+
+        Window.R.SelectedIndex = 0
+        Prompts.Answer("Yes")
+        Window.Button1.PerformClick()
+        Assert.Equal(0, Window.R.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Join_WithNoFilesOrOne_GivesANoticeAndWritesNothing()
+        Prompts.Answer("OK")
+        Window.Button6.PerformClick()
+        AddFiles({MakeFile("a.txt", "One")})
+        Prompts.Answer("OK")
+        Window.Button6.PerformClick()
+
+        Assert.Equal({"Notice", "Open", "Notice"}, Prompts.Captions)
+        Assert.Equal({"a.txt"}, Directory.GetFiles(Folder).Select(AddressOf Path.GetFileName))
+    End Sub
+
+    <Fact>
     Public Sub Join_WritesTheFilesInListOrderWithRuleSeparatorAndCase()
         AddFiles({MakeFile("a.txt", "Hello Cat"), MakeFile("b.txt", "cat nap")})
         Prompts.Answer("OK", "CAT")

@@ -18,6 +18,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Log_PutsTheNewestLineOnTopAndKeeps1000()
+        For i = 1 To 999
+            Window.Say("line " & i)
+        Next
+
+        Assert.Equal(1000, Window.RESULTS.Items.Count)
+        Assert.EndsWith(" - line 999", Window.RESULTS.Items(0).ToString())
+        Assert.EndsWith(" - Merge your files!", Window.RESULTS.Items(999).ToString())
+    End Sub
+
+    <Fact>
     Public Sub EstimatedSize_IsPainted()
         Dim label = Window.lSize
         Using image As New Drawing.Bitmap(label.Width, label.Height)
