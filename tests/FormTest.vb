@@ -2,8 +2,9 @@
 
 ''' <summary>
 ''' Starts the main window as the program does, through its default instance, with an emptied
-''' folder for the files that a test picks and joins. The folder stays, as the file dialogs start
-''' in the last one used. Each test ends with every queued answer used and no unexpected prompt.
+''' folder for the files that a test picks and joins, where the file dialogs start as a user
+''' would have them: Mono's file dialog can hang when it is moved to another folder while it
+''' fills its view. Each test ends with every queued answer used and no unexpected prompt.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
@@ -22,6 +23,8 @@ Public MustInherit Class FormTest
         End If
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Path.Combine(Folder, "xdg-open.log"))
         Window = Join_Text_Files.My.MyProject.Forms.Main
+        Window.OpenFileDialog1.InitialDirectory = Folder
+        Window.SaveFileDialog1.InitialDirectory = Folder
         Window.Show()
         Application.DoEvents()
     End Sub
@@ -34,7 +37,6 @@ Public MustInherit Class FormTest
 
     ' Picks the files at once in the open dialog, then gives the answers to the prompts that follow.
     Protected Sub AddFiles(paths As String(), ParamArray answers() As String)
-        Prompts.Answer("Open", Folder)
         Prompts.Answer("Open", String.Join(" ", paths.Select(Function(p) """" & Path.GetFileName(p) & """")))
         For Each a In answers
             Prompts.Answer(a)
@@ -44,7 +46,7 @@ Public MustInherit Class FormTest
 
     ' Names the output in the save dialog, then gives the answers to the prompts that follow.
     Protected Sub Join(output As String, ParamArray answers() As String)
-        Prompts.Answer("Save", output)
+        Prompts.Answer("Save", Path.GetFileName(output))
         For Each a In answers
             Prompts.Answer(a)
         Next

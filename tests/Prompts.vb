@@ -30,8 +30,8 @@ Friend Class Prompts
 
     Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
         Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso TypeOf f IsNot Join_Text_Files.Main)
-        ' A window stays answered while it closes; a file dialog still open after that has moved
-        ' to another folder and takes the next answer.
+        ' A window stays answered while it closes; one still open after that, or shown again, takes
+        ' the next answer.
         answeredTicks += 1
         If top Is answered AndAlso answeredTicks < 10 Then Return
         If top Is Nothing Then
@@ -61,8 +61,12 @@ Friend Class Prompts
             If a(1) IsNot Nothing Then
                 controls.First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = a(1)
             End If
-            ' The click comes after the tick, so that the timer also answers a prompt that it opens.
-            top.BeginInvoke(New Action(AddressOf button.PerformClick))
+            ' The click comes after the tick, so that the timer also answers a prompt that it opens;
+            ' the window's time to close counts from the click.
+            top.BeginInvoke(New Action(Sub()
+                                           answeredTicks = 0
+                                           button.PerformClick()
+                                       End Sub))
         End If
     End Sub
 
