@@ -12,7 +12,7 @@ Public Class FileListTests
 
     <Fact>
     Public Sub AddFiles_BinaryLookingFileAnsweredNoIsSkipped()
-        AddFiles({MakeFile("pic.PNG", "x"), MakeFile("notes.txt", New String("n"c, 1024))}, "No")
+        AddFiles({MakeFile("setup.EXE", "x"), MakeFile("notes.txt", New String("n"c, 1024))}, "No")
 
         Assert.Equal({"Open", "Binary"}, Prompts.Captions)
         Assert.Equal({"notes.txt"}, Names())

@@ -2,9 +2,9 @@
 
 ''' <summary>
 ''' Starts the main window as the program does, through its default instance, with an emptied
-''' folder for the files that a test picks and joins, where the file dialogs start as a user
-''' would have them: Mono's file dialog can hang when it is moved to another folder while it
-''' fills its view. Each test ends with every queued answer used and no unexpected prompt.
+''' folder for the files that a test picks and joins, where the file dialogs start. Mono's file
+''' dialog can hang when it leaves a folder while it still makes thumbnails of its images, so no
+''' test puts an image there. Each test ends with every queued answer used and no unexpected prompt.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
