@@ -304,6 +304,9 @@ NextGuy:
                 End If
             End If
 
+            ' Say lets clicks through, so the list is copied first: clearing or changing it during
+            ' the merge doesn't change what is joined.
+            Dim items(ListBox1.Items.Count - 1) As Object : ListBox1.Items.CopyTo(items, 0)
             Say("Writing to: " & f)
             'erase output file
             KillAFile(f)
@@ -315,8 +318,8 @@ NextGuy:
 
             ' The output was erased above and each file is appended in list order. Under On Error
             ' Resume Next a failing statement is skipped and the loop goes on to the next file.
-            For j = 0 To ListBox1.Items.Count - 1
-                s = Trim(ListBox1.Items(j).ToString)
+            For j = 0 To items.Length - 1
+                s = Trim(items(j).ToString)
                 If InStr(s, "<>") = 0 Then
                     Say("Error on " & s)
                     GoTo NextGuy
@@ -344,7 +347,7 @@ NextGuy:
                 End If
 
                 '   if not last one, add delimeter:
-                If j < ListBox1.Items.Count - 1 Then
+                If j < items.Length - 1 Then
                     ' The separator is added after the replacements, so it is never rewritten by
                     ' them. It comes before the case change, so custom separator text is also
                     ' upper- or lower-cased.

@@ -78,6 +78,20 @@ Public Class JoinTests
     End Sub
 
     <Fact>
+    Public Sub Join_ListClearedWhileJoining_JoinsTheFilesListedAtTheClick()
+        AddFiles({MakeFile("a.txt", "One"), MakeFile("b.txt", "Two")})
+        Window.chkOpen.Checked = False
+        ' The log's repaint lets the Clear button work once the join has begun.
+        AddHandler Window.Button6.EnabledChanged, Sub() If Not Window.Button6.Enabled Then Window.BeginInvoke(Sub() Window.Button3.PerformClick())
+        Dim output = Path.Combine(Folder, "out.txt")
+
+        Join(output, "Yes")
+
+        Assert.Equal(0, Window.ListBox1.Items.Count)
+        Assert.Equal("One" & vbCrLf & "Two", File.ReadAllText(output))
+    End Sub
+
+    <Fact>
     Public Sub Join_FileGoneSinceItWasAddedGivesNothingForIt()
         Dim gone = MakeFile("b.txt", "Two")
         AddFiles({MakeFile("a.txt", "One"), gone})
