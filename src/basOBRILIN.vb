@@ -25,15 +25,15 @@ Module basOBRILIN
 
 
     Public Sub Setup_Panel1()
-        Dim utopBorderSize As Integer = 10
+        Dim borderSize As Integer = 10
         With Main
-            .Panel1.Width = .ClientRectangle.Width - (utopBorderSize * 2)
-            .Panel1.Left = utopBorderSize
+            .Panel1.Width = .ClientRectangle.Width - (borderSize * 2)
+            .Panel1.Left = borderSize
             ' Leaves a 10-pixel gap below the panel.
-            .Panel1.Top = .ClientRectangle.Height - .Panel1.ClientRectangle.Height - utopBorderSize
+            .Panel1.Top = .ClientRectangle.Height - .Panel1.ClientRectangle.Height - borderSize
             .lblCopyright.Text = "Copyright © Contoso Labs"
-            .lblCopyright.Left = utopBorderSize
-            .lblURL.Left = .Panel1.ClientRectangle.Width - .lblURL.ClientRectangle.Width - utopBorderSize
+            .lblCopyright.Left = borderSize
+            .lblURL.Left = .Panel1.ClientRectangle.Width - .lblURL.ClientRectangle.Width - borderSize
             ' The division yields a Double rounded on assignment, e.g. panel 30 and label 13 give
             ' 15 - 6.5 = 8.5, stored as 8.
             .lblCopyright.Top = (.Panel1.ClientRectangle.Height / 2) - (.lblCopyright.ClientRectangle.Height / 2)
