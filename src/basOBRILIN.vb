@@ -47,7 +47,7 @@ Module basOBRILIN
             .lblTITLE.Text = APP_NAME
             .lblShortDesc.Text = APP_SHORT_DESC
 
-            .ICO.Left = 10
+            .ICO.Left = borderSize
             .ICO.Top = 3
 
             .lblTITLE.Left = .ICO.Right + 7
