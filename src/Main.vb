@@ -27,7 +27,7 @@ Public Class Main
         Call OPEN_ORDERING_URL()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ORDERBUTTON.Click
+    Private Sub ORDERBUTTON_Click(sender As Object, e As EventArgs) Handles ORDERBUTTON.Click
         Call OPEN_ORDERING_URL()
     End Sub
 
@@ -238,7 +238,7 @@ NextGuy:
         End If
 
     End Sub
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         DeleteSelected2()
     End Sub
 
